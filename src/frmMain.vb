@@ -353,8 +353,8 @@ Public Class frmMain
     End Sub
 
     Private Sub RemindersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemindersToolStripMenuItem.Click
-        frmReminder.MdiParent = Me
-        frmReminder.Show()
+        frmReminders.MdiParent = Me
+        frmReminders.Show()
     End Sub
 
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click

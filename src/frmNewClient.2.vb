@@ -7,7 +7,7 @@ Partial Public Class frmNewClient
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
 
-    Private Sub txtAge_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtAge_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAge.TextChanged
         If txtAge.Text = "" Then
 
         Else
@@ -16,7 +16,7 @@ Partial Public Class frmNewClient
 
     End Sub
 
-    Private Sub cmbTerm_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbTerm_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTerm.TextChanged
         ' Gated on age, not term: a term change with blank age skips recalculation.
         If txtAge.Text = "" Then
 
@@ -54,7 +54,7 @@ Partial Public Class frmNewClient
         txtPremium.Visible = True
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' Factors are recalculated before the checks, so this runs even when validation below
         ' fails.
         Faktors()
@@ -77,7 +77,7 @@ Partial Public Class frmNewClient
         End If
     End Sub
 
-    Private Sub cmbPolicyType_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbPolicyType_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPolicyType.TextChanged
         ' TextChanged fires on every edit, so partly typed text also reaches the message branch;
         ' TextBox2 keeps its earlier code.
         If cmbPolicyType.Text = "Ordinary" Then
@@ -89,7 +89,7 @@ Partial Public Class frmNewClient
         End If
     End Sub
 
-    Private Sub cmbStatus_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbStatus_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbStatus.TextChanged
         ' Unmatched text leaves TextBox1 unchanged and shows no message.
         If cmbStatus.Text = "In Force" Then
             TextBox1.Text = 21

@@ -15,12 +15,16 @@ Partial Public Class frmNewClient
     Friend WithEvents txtB As System.Windows.Forms.TextBox
 
 #Region "Variable Declarations"
-    Dim objcon13 As ClassCon
+    Dim objcon13 As New ClassCon
     Dim cmd13 As OleDbCommand
-    Dim objcon14 As ClassCon
+    Dim objcon14 As New ClassCon
     Dim cmd14 As OleDbCommand
-    Dim objcon15 As ClassCon
+    Dim objcon15 As New ClassCon
     Dim cmd15 As OleDbCommand
+    Dim objcon16 As New ClassCon
+    Dim cmd16 As OleDbCommand
+    Dim objcon17 As New ClassCon
+    Dim cmd17 As OleDbCommand
 #End Region
 
 #Region "Compute Accident Benefit"
@@ -231,6 +235,76 @@ Partial Public Class frmNewClient
             txtAccidentFigure.Text = 0
         End If
 
+    End Sub
+#End Region
+
+#Region "Look Up Factors"
+    ''' <summary>
+    ''' Fills the premium rate per thousand sum assured for the plan, age and term from RateChart,
+    ''' and the plan's rebates from Plans. A row not found leaves the boxes as they were.
+    ''' </summary>
+    Private Sub Faktors()
+        Try
+            If objcon16.con.State = ConnectionState.Closed Then
+                objcon16.con.Open()
+            End If
+            cmd16 = New OleDbCommand("select Factors from RateChart where (Plan_No=? and Age=? and Term=?)", objcon16.con)
+            cmd16.Parameters.AddWithValue("@Plan_No", cmbPlan_No.Text)
+            cmd16.Parameters.AddWithValue("@Age", txtAge.Text)
+            cmd16.Parameters.AddWithValue("@Term", cmbTerm.Text)
+            Dim rdr16 As OleDbDataReader
+            rdr16 = cmd16.ExecuteReader
+            If rdr16.Read Then
+                If IsDBNull(rdr16.Item("Factors")) Then
+                    txtMainFactors.Text = 0
+                Else
+                    txtMainFactors.Text = rdr16.Item("Factors")
+                End If
+            End If
+            rdr16.Close()
+            objcon16.con.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Try
+            If objcon17.con.State = ConnectionState.Closed Then
+                objcon17.con.Open()
+            End If
+            cmd17 = New OleDbCommand("select * from Plans where (Plan_No=?)", objcon17.con)
+            cmd17.Parameters.AddWithValue("@Plan_No", cmbPlan_No.Text)
+            Dim rdr17 As OleDbDataReader
+            rdr17 = cmd17.ExecuteReader
+            If rdr17.Read Then
+                ' Each box reads the Plans column that its name ends with, e.g. txtYRebate YRebate.
+                For Each box As TextBox In New TextBox() {txtYRebate, txtHyRebate, txtLsa50, txtLsa100, txtLsa1000}
+                    If IsDBNull(rdr17.Item(box.Name.Substring(3))) Then
+                        box.Text = 0
+                    Else
+                        box.Text = rdr17.Item(box.Name.Substring(3))
+                    End If
+                Next
+            End If
+            rdr17.Close()
+            objcon17.con.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+#End Region
+
+#Region "Large Sum Assured Rebate"
+    ''' <summary>
+    ''' Sets B, the rebate per thousand sum assured, from the band that the sum assured falls in:
+    ''' up to 50,000, 50,000 to 1,00,000, or above 1,00,000.
+    ''' </summary>
+    Private Sub LargeSum()
+        If txtSA.Text <= 50000 Then
+            txtB.Text = txtLsa50.Text
+        ElseIf txtSA.Text <= 100000 Then
+            txtB.Text = txtLsa100.Text
+        Else
+            txtB.Text = txtLsa1000.Text
+        End If
     End Sub
 #End Region
 

@@ -4,6 +4,13 @@ Option Explicit On
 Imports System.Data.OleDb
 Partial Public Class frmPresentation
     Inherits System.Windows.Forms.Form
+    Dim objcon2 As New ClassCon
+    Dim cmd2 As New OleDbCommand
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Loops()
+    End Sub
+
     ''' <summary>
     ''' Writes one Qdata row for each policy year from 1 to the term, reading every input straight
     ''' from the form. txtMoneyBack, txtReinvestment and txtRev carry running values from one year

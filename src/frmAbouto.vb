@@ -1,0 +1,3 @@
+Public Class frmAbouto
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmAgentCommReport
+    Inherits System.Windows.Forms.Form
+End Class

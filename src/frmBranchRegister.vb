@@ -1,0 +1,3 @@
+Public Class frmBranchRegister
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmClientFamily
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmClientNominee
+    Inherits System.Windows.Forms.Form
+End Class

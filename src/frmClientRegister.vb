@@ -1,0 +1,3 @@
+Public Class frmClientRegister
+    Inherits System.Windows.Forms.Form
+End Class

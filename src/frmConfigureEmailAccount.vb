@@ -1,0 +1,3 @@
+Public Class frmConfigureEmailAccount
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmCoverImages
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmCoverPage
+    Inherits System.Windows.Forms.Form
+End Class

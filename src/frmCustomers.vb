@@ -1,0 +1,3 @@
+Public Class frmCustomers
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmDBBackup
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmDeleteQuotation
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmDeposits
+    Inherits System.Windows.Forms.Form
+End Class

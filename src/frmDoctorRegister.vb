@@ -1,0 +1,3 @@
+Public Class frmDoctorRegister
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmDoctors
+    Inherits System.Windows.Forms.Form
+End Class

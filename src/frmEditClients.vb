@@ -1,0 +1,3 @@
+Public Class frmEditClients
+    Inherits System.Windows.Forms.Form
+End Class

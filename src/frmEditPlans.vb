@@ -1,0 +1,3 @@
+Public Class frmEditPlans
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmEmail
+    Inherits System.Windows.Forms.Form
+End Class

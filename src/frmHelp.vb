@@ -1,0 +1,3 @@
+Public Class frmHelp
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmLapsedPolicyRegister
+    Inherits System.Windows.Forms.Form
+End Class

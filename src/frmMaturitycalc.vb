@@ -1,0 +1,3 @@
+Public Class frmMaturitycalc
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmMedicalHistory
+    Inherits System.Windows.Forms.Form
+End Class

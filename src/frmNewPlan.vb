@@ -1,0 +1,3 @@
+Public Class frmNewPlan
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmOnlineFUPUpdate
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmPartPaymentRegister
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmPassword
+    Inherits System.Windows.Forms.Form
+End Class

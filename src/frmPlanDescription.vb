@@ -1,0 +1,3 @@
+Public Class frmPlanDescription
+    Inherits System.Windows.Forms.Form
+End Class

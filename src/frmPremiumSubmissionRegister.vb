@@ -1,0 +1,3 @@
+Public Class frmPremiumSubmissionRegister
+    Inherits System.Windows.Forms.Form
+End Class

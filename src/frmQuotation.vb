@@ -1,0 +1,3 @@
+Public Class frmQuotation
+    Inherits System.Windows.Forms.Form
+End Class

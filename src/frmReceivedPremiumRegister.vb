@@ -1,0 +1,3 @@
+Public Class frmReceivedPremiumRegister
+    Inherits System.Windows.Forms.Form
+End Class

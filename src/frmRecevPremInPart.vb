@@ -1,0 +1,3 @@
+Public Class frmRecevPremInPart
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmRevivalCalculator
+    Inherits System.Windows.Forms.Form
+End Class

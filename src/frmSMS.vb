@@ -1,0 +1,3 @@
+Public Class frmSMS
+    Inherits System.Windows.Forms.Form
+End Class

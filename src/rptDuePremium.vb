@@ -1,0 +1,3 @@
+Public Class rptDuePremium
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,18 @@
+CREATE TABLE Agents (Agent_Code TEXT, Agent_Name TEXT);
+CREATE TABLE insta ([date] TEXT);
+CREATE TABLE Mosey (Code1 TEXT, Compare1 TEXT, Code2 TEXT, Compare2 TEXT, Code3 TEXT, Compare3 TEXT, Code4 TEXT, Compare4 TEXT);
+CREATE TABLE Reminder (Event TEXT, Event_Type TEXT, Contact_Person TEXT, Contact_Number TEXT, [Time] TEXT, Dato DATETIME, Details TEXT);
+CREATE TABLE Customers (policy_no TEXT, short_name TEXT, doc DATETIME, plan INTEGER, term INTEGER, mode TEXT, instl_prem REAL, agent_code TEXT, fup DATETIME, status INTEGER);
+CREATE TABLE Clients (Client_ID TEXT, Plan_Name TEXT, Plan_No INTEGER, Term INTEGER, SA REAL, Issue_Date DATETIME);
+CREATE TABLE Plans (Plan_No INTEGER, Plan_Name TEXT, YRebate REAL, HyRebate REAL, Lsa50 REAL, Lsa100 REAL, Lsa1000 REAL);
+CREATE TABLE RateChart (Plan_No INTEGER, Age INTEGER, Term INTEGER, Factors REAL);
+CREATE TABLE BonusChart (Plan_Name TEXT, Premium_Years INTEGER, SA_JM_25 REAL, SA_AD_25 REAL, SA_JM_25_1_50 REAL, SA_AD_25_1_50 REAL, SA_JM_50 REAL, SA_AD_50 REAL);
+CREATE TABLE SVChart (Premium_Years INTEGER, Term INTEGER, Factors REAL);
+CREATE TABLE Branch (Branch_ID TEXT, Branch_Manager TEXT, Front_Office TEXT, Address1 TEXT, Address2 TEXT, Address3 TEXT, Phone TEXT, Division TEXT);
+CREATE TABLE Foot (Footer TEXT);
+INSERT INTO Foot VALUES ('');
+CREATE TABLE Submission (Policy_No TEXT, Client_Name TEXT, Issue_Date TEXT, Plan_No TEXT, Term TEXT, Mode TEXT, Premium_Amount TEXT, Agent_Code TEXT, Sub_Date TEXT, Payment_Type TEXT, CD_No TEXT);
+CREATE TABLE Qdata (Quot_No TEXT, Yer TEXT, Tdate TEXT, Age TEXT, YearlyPPT TEXT, Tax TEXT, ANetPPT TEXT, BonLoy TEXT, MoneyBack TEXT, Rev TEXT);
+CREATE TABLE Acc_162 (Term INTEGER, PPT INTEGER, Rates REAL);
+CREATE TABLE Acc_168 (Term INTEGER, PPT INTEGER, Rates REAL);
+CREATE TABLE Acc_169 (Term INTEGER, PPT INTEGER, Rates REAL);
