@@ -110,7 +110,7 @@ Public Class frmBranch
                     txtFront_Office.Text = dr.Item("Front_Office")
                 End If
                 If IsDBNull(dr.Item("Address1")) Then
-                    txtAddress1.Text = "No Rercord"
+                    txtAddress1.Text = "No Record"
                 Else
                     txtAddress1.Text = dr.Item("Address1")
                 End If

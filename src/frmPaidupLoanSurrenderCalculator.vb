@@ -326,7 +326,7 @@ Public Class frmPaidupLoanSurrenderCalculator
     ''' Load_Data raises this event by setting the date text. Until the date changes, txtMonth stays
     ''' "0", which falls in the month 1 to 3 bonus columns.
     ''' </summary>
-    Private Sub dtpIssue_Date_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpIssue_Date.TextChanged
+    Private Sub dtpIssue_Date_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpIssue_Date.TextChanged, dtpIssue_Date.ValueChanged
         Me.txtMonth.Text = Me.dtpIssue_Date.Value.Month
     End Sub
 End Class
