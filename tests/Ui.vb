@@ -28,7 +28,14 @@ Public Module Ui
                                      ' then close the main window, whose FormClosing ends the process.
                                      AddHandler Application.ThreadException, Sub(s, e) Return
                                      ready.Set()
-                                     Application.Run()
+                                     ' A message for a window already gone can throw from the loop itself.
+                                     Do
+                                         Try
+                                             Application.Run()
+                                             Exit Do
+                                         Catch ex As ArgumentException
+                                         End Try
+                                     Loop
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
         thread.IsBackground = True
