@@ -17,6 +17,10 @@ Public Module Ui
         For Each f In IO.Directory.GetFiles(Application.StartupPath, "smartagents.mdb*")
             IO.File.Delete(f)
         Next
+        ' The program's own ClassCon makes the database file from its schema.
+        Dim con = New smartagents.ClassCon().con
+        con.Open()
+        con.Close()
         Dim made As Control = Nothing
         Dim ready As New ManualResetEvent(False)
         Dim thread As New Thread(Sub()
@@ -131,13 +135,7 @@ Public Module Ui
         Return result
     End Function
 
-    ''' <summary>
-    ''' The program's database file, made from its schema by the program's own ClassCon.
-    ''' </summary>
     Private Function Open() As SqliteConnection
-        Dim con = New smartagents.ClassCon().con
-        con.Open()
-        con.Close()
         Dim sqlite As New SqliteConnection("Data Source=" & IO.Path.Combine(Application.StartupPath, "smartagents.mdb") & ";Journal Mode=WAL")
         sqlite.Open()
         Return sqlite
