@@ -192,6 +192,7 @@ Public Class frmMain
         frmNewPlan.Show()
     End Sub
     Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         Application.Exit()
         End
     End Sub
