@@ -22,10 +22,18 @@ Public Module Ui
         con.Open()
         con.Close()
         Dim made As Control = Nothing
+        Dim failure As Exception = Nothing
         Dim ready As New ManualResetEvent(False)
         Dim thread As New Thread(Sub()
-                                     made = New Control()
-                                     made.CreateControl()
+                                     ' Without a display the thread ends here, and every test fails at once.
+                                     Try
+                                         made = New Control()
+                                         made.CreateControl()
+                                     Catch ex As Exception
+                                         failure = ex
+                                         ready.Set()
+                                         Return
+                                     End Try
                                      Dim closer As New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
                                      AddHandler closer.Tick, AddressOf CloseBoxes
                                      ' The runner's end aborts this thread; without a handler, Windows Forms would
@@ -45,6 +53,7 @@ Public Module Ui
         thread.IsBackground = True
         thread.Start()
         ready.WaitOne()
+        If failure IsNot Nothing Then Throw failure
         Return made
     End Function
 
