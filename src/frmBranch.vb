@@ -53,13 +53,13 @@ Public Class frmBranch
                 End If
 
                 cmd = New OleDbCommand("UPDATE Branch SET Branch_Manager = ?, Front_Office = ?, Address1 = ?, Address2 = ?, Address3 = ?, Phone = ?, Division = ? WHERE Branch_ID = ?", objcon.con)
-                cmd.Parameters.AddWithValue("?", txtBranch_Manager.Text)
-                cmd.Parameters.AddWithValue("?", txtFront_Office.Text)
-                cmd.Parameters.AddWithValue("?", txtAddress1.Text)
-                cmd.Parameters.AddWithValue("?", txtAddress2.Text)
-                cmd.Parameters.AddWithValue("?", txtAddress3.Text)
-                cmd.Parameters.AddWithValue("?", txtPhone.Text)
-                cmd.Parameters.AddWithValue("?", txtDivision.Text)
+                cmd.Parameters.AddWithValue("?", If(txtBranch_Manager.Text = "No Record", DBNull.Value, txtBranch_Manager.Text))
+                cmd.Parameters.AddWithValue("?", If(txtFront_Office.Text = "No Record", DBNull.Value, txtFront_Office.Text))
+                cmd.Parameters.AddWithValue("?", If(txtAddress1.Text = "No Record", DBNull.Value, txtAddress1.Text))
+                cmd.Parameters.AddWithValue("?", If(txtAddress2.Text = "No Record", DBNull.Value, txtAddress2.Text))
+                cmd.Parameters.AddWithValue("?", If(txtAddress3.Text = "No Record", DBNull.Value, txtAddress3.Text))
+                cmd.Parameters.AddWithValue("?", If(txtPhone.Text = "No Record", DBNull.Value, txtPhone.Text))
+                cmd.Parameters.AddWithValue("?", If(txtDivision.Text = "No Record", DBNull.Value, txtDivision.Text))
                 ' OLE DB binds parameters by position, not by name, so Branch_ID goes last to
                 ' match the WHERE placeholder; keep this order in step with the SQL.
                 cmd.Parameters.AddWithValue("?", txtBranch_ID.Text)
@@ -97,8 +97,7 @@ Public Class frmBranch
                 Button1.Text = "Save"
 
             ElseIf dr.Read Then
-                ' A NULL column is shown as placeholder text; an Update then writes that text into
-                ' the column.
+                ' A NULL column is shown as placeholder text, which Update writes back as NULL.
                 If IsDBNull(dr.Item("Branch_Manager")) Then
                     txtBranch_Manager.Text = "No Record"
                 Else

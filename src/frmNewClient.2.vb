@@ -32,10 +32,10 @@ Partial Public Class frmNewClient
         If txtAge.Text = "" Then
             MsgBox("Please fill data properly", MsgBoxStyle.Information, "Information")
             txtAge.Focus()
-        ElseIf txtSA.Text <= 0 Then
+        ElseIf Val(txtSA.Text) <= 0 Then
             MsgBox("Please fill data properly", MsgBoxStyle.Information, "Information")
             txtSA.Focus()
-        ElseIf cmbTerm.Text = 0 Then
+        ElseIf Val(cmbTerm.Text) = 0 Then
             MsgBox("Please fill data properly", MsgBoxStyle.Information, "Information")
             cmbTerm.Focus()
         ElseIf cmbMode.Text = "Select" Then
@@ -43,9 +43,13 @@ Partial Public Class frmNewClient
             cmbMode.Focus()
         Else
 
-            AccidentBenefit()
-            LargeSum()
-            Premium_Calc()
+            Try
+                AccidentBenefit()
+                LargeSum()
+                Premium_Calc()
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
 
         End If
     End Sub
@@ -61,19 +65,23 @@ Partial Public Class frmNewClient
         If txtAge.Text = "" Then
             MsgBox("Please fill data properly", MsgBoxStyle.Information, "Information")
             txtAge.Focus()
-        ElseIf txtSA.Text <= 0 Then
+        ElseIf Val(txtSA.Text) <= 0 Then
             MsgBox("Please fill data properly", MsgBoxStyle.Information, "Information")
             txtSA.Focus()
-        ElseIf cmbTerm.Text = 0 Then
+        ElseIf Val(cmbTerm.Text) = 0 Then
             MsgBox("Please fill data properly", MsgBoxStyle.Information, "Information")
             cmbTerm.Focus()
         ElseIf cmbMode.Text = "Select" Then
             MsgBox("Please fill data properly", MsgBoxStyle.Information, "Information")
             cmbMode.Focus()
         Else
-            AccidentBenefit()
-            LargeSum()
-            Premium_Calc()
+            Try
+                AccidentBenefit()
+                LargeSum()
+                Premium_Calc()
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
         End If
     End Sub
 

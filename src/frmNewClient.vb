@@ -31,7 +31,7 @@ Partial Public Class frmNewClient
     ''' <summary>
     ''' Plans are matched on the exact combo text, with no Else, so a plan not listed here leaves
     ''' the previous accident figure in place. Most branches divide the sum-assured text directly,
-    ''' which converts it to a number at run time and throws outside any Try if it is blank or not
+    ''' which converts it to a number at run time and throws to the caller's Try if it is not
     ''' numeric.
     ''' </summary>
     Private Sub AccidentBenefit()
@@ -143,6 +143,7 @@ Partial Public Class frmNewClient
                 rdr13.Close()
                 objcon13.con.Close()
             Catch ex As Exception
+                objcon13.con.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End If
@@ -175,6 +176,7 @@ Partial Public Class frmNewClient
                 rdr14.Close()
                 objcon14.con.Close()
             Catch ex As Exception
+                objcon14.con.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End If
@@ -198,6 +200,7 @@ Partial Public Class frmNewClient
                 rdr15.Close()
                 objcon15.con.Close()
             Catch ex As Exception
+                objcon15.con.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End If

@@ -80,7 +80,9 @@ Public Class frmPaidupLoanSurrenderCalculator
                     Me.txtSA.Text = reader.Item("SA")
                 End If
                 If IsDBNull(reader.Item("Issue_Date")) = True Then
-                    Me.dtpIssue_Date.Text = "No Record"
+                    ' The picker takes no placeholder text, so a missing issue date falls back
+                    ' to today.
+                    Me.dtpIssue_Date.Text = Today
                 Else
                     Me.dtpIssue_Date.Text = reader.Item("Issue_Date")
                 End If
@@ -88,18 +90,19 @@ Public Class frmPaidupLoanSurrenderCalculator
             reader.Close()
             objcon.con.Close()
         Catch ex As Exception
+            objcon.con.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
     ''' Picks the bonus column by sum assured band and issue month. The _JM_ columns cover months 1
-    ''' to 3 and the _AD_ columns cover months 4 to 12. If no chart row matches, txtBonus keeps its
-    ''' earlier value.
+    ''' to 3 and the _AD_ columns cover months 4 to 12. If no chart row matches, the bonus is 0.
     ''' </summary>
     Private Sub LoadBonus()
+        Me.txtBonus.Text = 0
         ' These conditions convert the text to numbers outside the Try, so non-numeric SA or month
-        ' text throws from here. Branches are tested in order, so an SA of exactly 25000 takes
-        ' this first band.
+        ' text throws from here to Calculate's Catch. Branches are tested in order, so an SA of
+        ' exactly 25000 takes this first band.
         If txtSA.Text <= 25000 And txtMonth.Text <= 3 Then
             Try
                 If objcon11.con.State = ConnectionState.Closed Then
@@ -242,9 +245,10 @@ Public Class frmPaidupLoanSurrenderCalculator
     End Sub
     ''' <summary>
     ''' Looks up the surrender factor, a percentage, for the premium years and term. If no row
-    ''' matches, txtSFactors keeps its earlier value.
+    ''' matches, the factor is 0.
     ''' </summary>
     Private Sub LoadFactors()
+        Me.txtSFactors.Text = 0
         Try
             If objcon10.con.State = ConnectionState.Closed Then
                 objcon10.con.Open()
@@ -308,18 +312,23 @@ Public Class frmPaidupLoanSurrenderCalculator
         Call Load_Data()
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' Both lookups must run first because the formulas below read the hidden boxes they fill.
-        Call LoadBonus()
-        Call LoadFactors()
-        ' Paid-up value is premium years / term × SA, plus bonus per thousand × SA. For example,
-        ' 10 / 20 × 100000 + 40 / 1000 × 100000 = 50000 + 4000 = 54000. A term of 0 makes the
-        ' division infinite and CLng then throws; nothing in this handler catches it.
-        Me.txtRPaidup.Text = CLng(cmbPremiumYears.Text / cmbTerm.Text * txtSA.Text + txtBonus.Text / 1000 * txtSA.Text)
-        ' Reads the paid-up value back after CLng rounding. For example, a factor of 30 gives 30 ×
-        ' 54000 / 100 = 16200.
-        Me.txtRSurrender.Text = CLng(txtSFactors.Text * txtRPaidup.Text / 100)
-        ' Loan value is 90% of the rounded surrender value, so 16200 gives 14580.
-        Me.txtRLoan.Text = CLng(txtRSurrender.Text * 90 / 100)
+        Try
+            ' Both lookups must run first because the formulas below read the hidden boxes they
+            ' fill.
+            Call LoadBonus()
+            Call LoadFactors()
+            ' Paid-up value is premium years / term × SA, plus bonus per thousand × SA. For
+            ' example, 10 / 20 × 100000 + 40 / 1000 × 100000 = 50000 + 4000 = 54000. A term of 0
+            ' makes the division infinite and CLng then throws, and its message is shown.
+            Me.txtRPaidup.Text = CLng(cmbPremiumYears.Text / cmbTerm.Text * txtSA.Text + txtBonus.Text / 1000 * txtSA.Text)
+            ' Reads the paid-up value back after CLng rounding. For example, a factor of 30 gives
+            ' 30 × 54000 / 100 = 16200.
+            Me.txtRSurrender.Text = CLng(txtSFactors.Text * txtRPaidup.Text / 100)
+            ' Loan value is 90% of the rounded surrender value, so 16200 gives 14580.
+            Me.txtRLoan.Text = CLng(txtRSurrender.Text * 90 / 100)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>

@@ -28,7 +28,8 @@ Public Class frmPremiumSubmission
             ' used, so a typed policy number works too.
             cmd1.Parameters.AddWithValue("@policy_no", Me.cmbSlectPolicy.Text)
             Dim dr As OleDbDataReader = cmd1.ExecuteReader()
-            ' With no matching row, every field keeps what it showed before.
+            ' With no matching row, the fields are cleared as after a save, so that no other
+            ' policy's details are saved under this number.
             If dr.Read Then
                 If IsDBNull(dr("short_name")) Then
                     ' Placeholders such as "No Record" stay in the boxes and are saved as they are
@@ -77,10 +78,19 @@ Public Class frmPremiumSubmission
                 End If
 
 
+            Else
+                Me.txtClient_Name.Text = ""
+                Me.dtpIssue_Date.Text = Today
+                Me.txtPlan_No.Text = ""
+                Me.txtTerm.Text = ""
+                Me.cmbMode.Text = ""
+                Me.txtPremium_Amount.Text = 0
+                Me.txtAgent_Code.Text = ""
             End If
             dr.Close()
             objcon1.con.Close()
         Catch ex As Exception
+            objcon1.con.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub

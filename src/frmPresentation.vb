@@ -8,7 +8,13 @@ Partial Public Class frmPresentation
     Dim cmd2 As New OleDbCommand
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Loops()
+        Try
+            Loops()
+        Catch ex As Exception
+            ' A failed row leaves the connection that Loops opened for it open.
+            objcon2.con.Close()
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
@@ -92,10 +98,10 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack
                     Dim mm As Double
                     For month As Integer = 11 To 15
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 11 Then
                             txtRev.Text = 0
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 11 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -106,10 +112,10 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 40 / 100 'MoneyBack
                     Dim mm As Double
                     For month As Integer = 16 To 20
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 16 Then
                             txtRev.Text = 0
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 16 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -140,9 +146,9 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 15 / 100 'MoneyBack
                     Dim mm As Double
                     For month As Integer = 11 To 15
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 11 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 11 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -153,9 +159,9 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 15 / 100 'MoneyBack
                     Dim mm As Double
                     For month As Integer = 16 To 20
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 16 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 16 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -166,9 +172,9 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 40 / 100 'MoneyBack
                     Dim mm As Double
                     For month As Integer = 21 To 25
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 21 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 16 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -199,9 +205,9 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 40 / 100 'MoneyBack
                     Dim mm As Double
                     For month As Integer = 9 To 12
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 9 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 9 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -214,9 +220,9 @@ Partial Public Class frmPresentation
                     ' back.
                     Dim mm As Double
                     For month As Integer = 13 To 15
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 13 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 13 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -247,9 +253,9 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 25 / 100 'MoneyBack
                     Dim mm As Double
                     For month As Integer = 9 To 12
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 9 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 9 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -260,9 +266,9 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 25 / 100 'MoneyBack
                     Dim mm As Double
                     For month As Integer = 13 To 15
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 13 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 13 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -274,9 +280,9 @@ Partial Public Class frmPresentation
                     ' txtMoneyBack by the preceding years.
                     Dim mm As Double
                     For month As Integer = 16 To 20
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 16 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 16 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -307,9 +313,9 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack
                     Dim mm As Double
                     For month As Integer = 9 To 12
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 9 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 9 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -320,9 +326,9 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack
                     Dim mm As Double
                     For month As Integer = 13 To 15
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 13 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 13 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -333,9 +339,9 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack
                     Dim mm As Double
                     For month As Integer = 16 To 18
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 16 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 16 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -347,9 +353,9 @@ Partial Public Class frmPresentation
                     ' txtMoneyBack by years 19 to 24.
                     Dim mm As Double
                     For month As Integer = 19 To 25
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 19 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 19 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -406,9 +412,9 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 60 / 100 'MoneyBack
                     Dim mm As Double
                     For month As Integer = 11 To 15
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 11 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 11 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -439,9 +445,9 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 20 / 100
                     Dim mm As Double
                     For month As Integer = 11 To 15
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 11 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 11 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -452,9 +458,9 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 40 / 100 ' Money Back 
                     Dim mm As Double
                     For month As Integer = 16 To 20
-                        mm = Val((txtReinvestment.Text + txtMoneyBack.Text) * 8 / 100)
+                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
                         If month = 16 Then
-                            txtReinvestment.Text = txtReinvestment.Text + mm
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
                         ElseIf month > 16 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If

@@ -58,16 +58,15 @@ Public Class frmReminders
                 objPlayer.Stop()
             End If
             While dr.Read
-                ' Only the first column goes through ToString. The others rely on implicit
-                ' conversion to String, so a DBNull field throws and the rows after it are not
-                ' added.
+                ' ToString shows an empty (DBNull) field as blank. Dato is never empty here, as
+                ' the query matches it.
                 Dim item As New ListViewItem(dr("Event").ToString)
-                item.SubItems.Add(dr("Event_Type"))
-                item.SubItems.Add(dr("Contact_Person"))
-                item.SubItems.Add(dr("Contact_Number"))
-                item.SubItems.Add(dr("Time"))
+                item.SubItems.Add(dr("Event_Type").ToString)
+                item.SubItems.Add(dr("Contact_Person").ToString)
+                item.SubItems.Add(dr("Contact_Number").ToString)
+                item.SubItems.Add(dr("Time").ToString)
                 item.SubItems.Add(dr("Dato"))
-                item.SubItems.Add(dr("Details"))
+                item.SubItems.Add(dr("Details").ToString)
 
                 ListView1.Items.Add(item)
             End While
@@ -78,6 +77,8 @@ Public Class frmReminders
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
+            ' Closing the connection on an error also closes the reader left open on it.
+            objcon12.con.Close()
         End Try
     End Sub
     Private Sub listcol()
@@ -110,9 +111,9 @@ Public Class frmReminders
             End If
             While dr12.Read
                 Dim item As New ListViewItem(dr12("policy_no").ToString)
-                item.SubItems.Add(dr12("short_name"))
-                item.SubItems.Add(dr12("mode"))
-                item.SubItems.Add(dr12("instl_prem"))
+                item.SubItems.Add(dr12("short_name").ToString)
+                item.SubItems.Add(dr12("mode").ToString)
+                item.SubItems.Add(dr12("instl_prem").ToString)
                 item.SubItems.Add(dr12("fup"))
                 ListView2.Items.Add(item)
             End While
@@ -123,6 +124,7 @@ Public Class frmReminders
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
+            objcon121.con.Close()
         End Try
     End Sub
     Public Sub FillListView3(ByVal ListView3 As ListView)
@@ -140,9 +142,9 @@ Public Class frmReminders
             End If
             While dr122.Read
                 Dim item As New ListViewItem(dr122("policy_no").ToString)
-                item.SubItems.Add(dr122("short_name"))
-                item.SubItems.Add(dr122("mode"))
-                item.SubItems.Add(dr122("instl_prem"))
+                item.SubItems.Add(dr122("short_name").ToString)
+                item.SubItems.Add(dr122("mode").ToString)
+                item.SubItems.Add(dr122("instl_prem").ToString)
                 ListView3.Items.Add(item)
             End While
             dr122.Close()
@@ -152,6 +154,7 @@ Public Class frmReminders
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
+            objcon1212.con.Close()
         End Try
     End Sub
 End Class

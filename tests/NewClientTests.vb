@@ -83,6 +83,16 @@ Public Class NewClientTests
     End Sub
 
     <Fact>
+    Public Sub APlanWithNoRatesShowsTheError()
+        Run(Sub()
+                Dim form = Client("14", "100000", "Y")
+                Premium(form)
+                Assert.Equal({"Conversion from string """" to type 'Double' is not valid."}, Boxes)
+                form.Dispose()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StatusAndPolicyTypeGiveTheirCodes()
         Run(Sub()
                 Dim form = Client("75", "100000", "Y")
@@ -101,13 +111,22 @@ Public Class NewClientTests
     End Sub
 
     <Fact>
-    Public Sub BlankAgeAsksForTheData()
+    Public Sub BlankAgeSumAssuredOrTermAsksForTheData()
         Run(Sub()
                 Dim form = Client("75", "100000", "Y")
                 Part(form, "txtAge").Text = ""
                 Part(form, "txtPremium").Text = ""
                 Assert.Equal("", Premium(form))
                 Assert.Equal({"Please fill data properly"}, Boxes)
+                Part(form, "txtAge").Text = "30"
+                For Each box In {"txtSA", "cmbTerm"}
+                    Dim kept = Part(form, box).Text
+                    Part(form, box).Text = ""
+                    Boxes.Clear()
+                    Assert.Equal("", Premium(form))
+                    Assert.Equal({"Please fill data properly"}, Boxes)
+                    Part(form, box).Text = kept
+                Next
                 form.Dispose()
             End Sub)
     End Sub

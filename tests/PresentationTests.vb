@@ -37,6 +37,9 @@ Public Class PresentationTests
                 Assert.Equal("20000", years(9)(8))
                 Assert.Equal(29386.56, CDbl(years(9)(9)), 2)
                 Assert.Equal("40000", years(19)(8))
+                ' Each later instalment joins the reinvested total and grows with it.
+                Assert.Equal(72565.06, CDbl(years(14)(9)), 2)
+                Assert.Equal(165395.01, CDbl(years(19)(9)), 2)
             End Sub)
     End Sub
 

@@ -39,7 +39,7 @@ Public Class ScreensTests
     End Sub
 
     <Fact>
-    Public Sub BranchShowsPlaceholdersForEmptyColumns()
+    Public Sub BranchShowsPlaceholdersForEmptyColumnsAndUpdateKeepsThemEmpty()
         Run(Sub()
                 Exec("insert into Branch (Branch_ID) values ('B8')")
                 Dim form As New frmBranch
@@ -50,6 +50,9 @@ Public Class ScreensTests
                     Assert.Equal("No Record", Part(form, box).Text)
                 Next
                 Assert.False(Part(form, "txtBranch_ID").Enabled)
+                Part(form, "txtPhone").Text = "2345"
+                Part(form, "Button1").PerformClick()
+                Assert.Equal(New Object() {"B8", DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, "2345", DBNull.Value}, Rows("select * from Branch").Single())
                 form.Dispose()
             End Sub)
     End Sub
@@ -93,6 +96,14 @@ Public Class ScreensTests
                 Assert.Equal({"Record Inserted Successfully ..."}, Boxes)
                 Assert.Equal("", Part(form, "txtClient_Name").Text)
                 Assert.Equal("Select", Part(form, "cmbPaymenType").Text)
+
+                ' A policy with no record clears the details that the one before it loaded.
+                Part(form, "cmbSlectPolicy").Text = "P2"
+                Part(form, "Button3").PerformClick()
+                Part(form, "cmbSlectPolicy").Text = "P9"
+                Part(form, "Button3").PerformClick()
+                Assert.Equal("", Part(form, "txtClient_Name").Text)
+                Assert.Equal("0", Part(form, "txtPremium_Amount").Text)
                 form.Dispose()
             End Sub)
     End Sub
@@ -119,6 +130,34 @@ Public Class ScreensTests
                 Assert.Equal("16200", Part(form, "txtRSurrender").Text)
                 Assert.Equal("14580", Part(form, "txtRLoan").Text)
                 Assert.Empty(Boxes)
+                form.Dispose()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SurrenderCalculatorCopesWithMissingValues()
+        Run(Sub()
+                Exec("insert into Plans (Plan_No, Plan_Name) values (14, 'Endowment')")
+                Exec("insert into Clients (Client_ID, Plan_Name, Plan_No, Term, SA) values ('C1', 'Endowment', 14, 20, 100000)")
+                Exec("insert into BonusChart values ('Endowment', 10, 1, 2, 3, 4, 40, 40)")
+                Exec("insert into SVChart values (10, 20, 30)")
+                Dim form As New frmPaidupLoanSurrenderCalculator
+                form.Show()
+                Part(form, "Button2").PerformClick()
+                Assert.Equal("Conversion from string ""Years"" to type 'Double' is not valid.", Boxes.Last())
+                Boxes.Clear()
+                Part(form, "Button1").PerformClick()
+                Assert.Empty(Boxes)
+                Assert.Equal("100000", Part(form, "txtSA").Text)
+                Assert.Equal(Date.Today, Part(form, "dtpIssue_Date").Value.Date)
+                Part(form, "cmbPremiumYears").Text = "10"
+                Part(form, "Button2").PerformClick()
+                Assert.Equal("54000", Part(form, "txtRPaidup").Text)
+                ' No chart rows for 12 years: no bonus and no surrender factor, not the last ones.
+                Part(form, "cmbPremiumYears").Text = "12"
+                Part(form, "Button2").PerformClick()
+                Assert.Equal("60000", Part(form, "txtRPaidup").Text)
+                Assert.Equal("0", Part(form, "txtRSurrender").Text)
                 form.Dispose()
             End Sub)
     End Sub

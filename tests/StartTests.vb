@@ -116,19 +116,25 @@ Public Class StartTests
                 Exec("insert into Reminder values ('Birthday', 'Visit', 'Anil', '97', '11:00 AM', ?, '')", Day(Date.Today.AddDays(1)))
                 Exec("insert into Customers (policy_no, short_name, mode, instl_prem, fup, status) values ('P1', 'Ravi', 'Y', 5000, ?, 21)", Day(Date.Today))
                 Exec("insert into Customers (policy_no, short_name, mode, instl_prem, fup, status) values ('P2', 'Anil', 'H', 2500, ?, 41)", Day(Date.Today.AddDays(3)))
+                ' Empty fields show blank and don't stop the lists.
+                Exec("insert into Reminder (Event, Dato) values ('Visit', ?)", Day(Date.Today))
+                Exec("insert into Customers (policy_no, fup, status) values ('P3', ?, 41)", Day(Date.Today))
 
                 Dim list As New frmReminders
                 list.Show()
                 Dim reminders = Part(list, "ListView1").Items
-                Assert.Equal(1, reminders.Count)
+                Assert.Equal(2, reminders.Count)
                 Assert.Equal("Renewal", reminders(0).Text)
                 Assert.Equal("Bring form", reminders(0).SubItems(6).Text)
+                Assert.Equal("", reminders(1).SubItems(1).Text)
                 Dim due = Part(list, "ListView2").Items
-                Assert.Equal(1, due.Count)
+                Assert.Equal(2, due.Count)
                 Assert.Equal("P1", due(0).Text)
+                Assert.Equal("", due(1).SubItems(1).Text)
                 Dim lapsed = Part(list, "ListView3").Items
-                Assert.Equal(1, lapsed.Count)
+                Assert.Equal(2, lapsed.Count)
                 Assert.Equal("P2", lapsed(0).Text)
+                Assert.Equal("P3", lapsed(1).Text)
                 Assert.Empty(Boxes)
                 list.Dispose()
             End Sub)
