@@ -10,9 +10,8 @@ Public Class frmBranch
         ' "Update" for one that exists.
         If Button1.Text = "Save" Then
             Try
-                ' State 0 is ConnectionState.Closed; opening only when closed avoids an error on
-                ' an already open connection.
-                If objcon.con.State = 0 Then
+                ' Opening only when closed avoids an error on an already open connection.
+                If objcon.con.State = ConnectionState.Closed Then
                     objcon.con.Open()
                 End If
                 ' With no column list, the eight values must follow the Branch table's own column
@@ -48,7 +47,7 @@ Public Class frmBranch
 
         ElseIf Button1.Text = "Update" Then
             Try
-                If objcon.con.State = 0 Then
+                If objcon.con.State = ConnectionState.Closed Then
                     objcon.con.Open()
                 End If
 
@@ -83,7 +82,7 @@ Public Class frmBranch
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
-            If objcon12.con.State = 0 Then
+            If objcon12.con.State = ConnectionState.Closed Then
                 objcon12.con.Open()
             End If
 
