@@ -73,11 +73,11 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack 
                 ElseIf yer = 10 Then
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack
-                    Dim mm As Double
-                    ' The loop variable counts policy years since the previous instalment, not
-                    ' months, so five passes compound five years at 8%.
-                    For month As Integer = 6 To 10
-                        mm = Val(txtMoneyBack.Text * 8 / 100)
+                    Dim interest As Double
+                    ' The loop runs over the policy years since the previous instalment, so five
+                    ' passes compound five years at 8%.
+                    For reinvestYear As Integer = 6 To 10
+                        interest = Val(txtMoneyBack.Text * 8 / 100)
                         ' txtReinvestment must already hold a number such as 0 before the first
                         ' reinvestment year, because its text is converted to Double for this test
                         ' and empty or non-numeric text throws. When it is 0, the first pass
@@ -85,8 +85,8 @@ Partial Public Class frmPresentation
                         If txtReinvestment.Text = 0 Then
                             ' Example: SA 100000 gives an instalment of 20000. The first pass
                             ' makes 21600, and four more passes at 8% give about 29386.56.
-                            txtReinvestment.Text = txtMoneyBack.Text + mm
-                        ElseIf month > 5 Then
+                            txtReinvestment.Text = txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 5 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -96,13 +96,13 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 15 Then
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 11 To 15
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 11 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 11 To 15
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 11 Then
                             txtRev.Text = 0
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 11 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 11 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -110,13 +110,13 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 20 Then
                     txtMoneyBack.Text = txtSA.Text * 40 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 16 To 20
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 16 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 16 To 20
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 16 Then
                             txtRev.Text = 0
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 16 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 16 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -131,11 +131,11 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 15 / 100 'MoneyBack
                 ElseIf yer = 10 Then
                     txtMoneyBack.Text = txtSA.Text * 15 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 6 To 10
-                        mm = Val(txtMoneyBack.Text * 8 / 100)
+                    Dim interest As Double
+                    For reinvestYear As Integer = 6 To 10
+                        interest = Val(txtMoneyBack.Text * 8 / 100)
                         If txtReinvestment.Text = 0 Then
-                            txtReinvestment.Text = txtMoneyBack.Text + mm
+                            txtReinvestment.Text = txtMoneyBack.Text + interest
                         Else
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -144,12 +144,12 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 15 Then
                     txtMoneyBack.Text = txtSA.Text * 15 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 11 To 15
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 11 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 11 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 11 To 15
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 11 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 11 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -157,12 +157,12 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 20 Then
                     txtMoneyBack.Text = txtSA.Text * 15 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 16 To 20
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 16 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 16 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 16 To 20
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 16 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 16 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -170,12 +170,12 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 25 Then
                     txtMoneyBack.Text = txtSA.Text * 40 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 21 To 25
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 21 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 16 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 21 To 25
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 21 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 16 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -190,11 +190,11 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 30 / 100 'MoneyBack
                 ElseIf yer = 8 Then
                     txtMoneyBack.Text = txtSA.Text * 30 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 5 To 8
-                        mm = Val(txtMoneyBack.Text * 8 / 100)
+                    Dim interest As Double
+                    For reinvestYear As Integer = 5 To 8
+                        interest = Val(txtMoneyBack.Text * 8 / 100)
                         If txtReinvestment.Text = 0 Then
-                            txtReinvestment.Text = txtMoneyBack.Text + mm
+                            txtReinvestment.Text = txtMoneyBack.Text + interest
                         Else
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -203,12 +203,12 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 12 Then
                     txtMoneyBack.Text = txtSA.Text * 40 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 9 To 12
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 9 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 9 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 9 To 12
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 9 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 9 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -218,12 +218,12 @@ Partial Public Class frmPresentation
                     ' No new instalment is set in this year. txtMoneyBack still holds the 0
                     ' written in the years since the last instalment, so this row records 0 money
                     ' back.
-                    Dim mm As Double
-                    For month As Integer = 13 To 15
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 13 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 13 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 13 To 15
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 13 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 13 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -238,11 +238,11 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 25 / 100 'MoneyBack
                 ElseIf yer = 8 Then
                     txtMoneyBack.Text = txtSA.Text * 25 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 5 To 8
-                        mm = Val(txtMoneyBack.Text * 8 / 100)
+                    Dim interest As Double
+                    For reinvestYear As Integer = 5 To 8
+                        interest = Val(txtMoneyBack.Text * 8 / 100)
                         If txtReinvestment.Text = 0 Then
-                            txtReinvestment.Text = txtMoneyBack.Text + mm
+                            txtReinvestment.Text = txtMoneyBack.Text + interest
                         Else
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -251,12 +251,12 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 12 Then
                     txtMoneyBack.Text = txtSA.Text * 25 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 9 To 12
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 9 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 9 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 9 To 12
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 9 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 9 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -264,12 +264,12 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 15 Then
                     txtMoneyBack.Text = txtSA.Text * 25 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 13 To 15
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 13 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 13 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 13 To 15
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 13 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 13 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -278,12 +278,12 @@ Partial Public Class frmPresentation
                 ElseIf yer = 20 Then
                     ' As in plan 106, this year sets no instalment and records the 0 left in
                     ' txtMoneyBack by the preceding years.
-                    Dim mm As Double
-                    For month As Integer = 16 To 20
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 16 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 16 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 16 To 20
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 16 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 16 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -298,11 +298,11 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack
                 ElseIf yer = 8 Then
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 5 To 8
-                        mm = Val(txtMoneyBack.Text * 8 / 100)
+                    Dim interest As Double
+                    For reinvestYear As Integer = 5 To 8
+                        interest = Val(txtMoneyBack.Text * 8 / 100)
                         If txtReinvestment.Text = 0 Then
-                            txtReinvestment.Text = txtMoneyBack.Text + mm
+                            txtReinvestment.Text = txtMoneyBack.Text + interest
                         Else
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -311,12 +311,12 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 12 Then
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 9 To 12
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 9 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 9 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 9 To 12
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 9 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 9 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -324,12 +324,12 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 15 Then
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 13 To 15
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 13 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 13 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 13 To 15
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 13 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 13 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -337,12 +337,12 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 18 Then
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 16 To 18
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 16 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 16 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 16 To 18
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 16 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 16 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -351,12 +351,12 @@ Partial Public Class frmPresentation
                 ElseIf yer = 25 Then
                     ' This year sets no instalment either, so the row records the 0 left in
                     ' txtMoneyBack by years 19 to 24.
-                    Dim mm As Double
-                    For month As Integer = 19 To 25
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 19 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 19 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 19 To 25
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 19 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 19 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -397,11 +397,11 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack
                 ElseIf yer = 10 Then
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 6 To 10
-                        mm = Val(txtMoneyBack.Text * 8 / 100)
+                    Dim interest As Double
+                    For reinvestYear As Integer = 6 To 10
+                        interest = Val(txtMoneyBack.Text * 8 / 100)
                         If txtReinvestment.Text = 0 Then
-                            txtReinvestment.Text = txtMoneyBack.Text + mm
+                            txtReinvestment.Text = txtMoneyBack.Text + interest
                         Else
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -410,12 +410,12 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 15 Then
                     txtMoneyBack.Text = txtSA.Text * 60 / 100 'MoneyBack
-                    Dim mm As Double
-                    For month As Integer = 11 To 15
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 11 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 11 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 11 To 15
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 11 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 11 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -430,11 +430,11 @@ Partial Public Class frmPresentation
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 ' Money Back 
                 ElseIf yer = 10 Then
                     txtMoneyBack.Text = txtSA.Text * 20 / 100 ' Money Back 
-                    Dim mm As Double
-                    For month As Integer = 6 To 10
-                        mm = Val(txtMoneyBack.Text * 8 / 100)
+                    Dim interest As Double
+                    For reinvestYear As Integer = 6 To 10
+                        interest = Val(txtMoneyBack.Text * 8 / 100)
                         If txtReinvestment.Text = 0 Then
-                            txtReinvestment.Text = txtMoneyBack.Text + mm
+                            txtReinvestment.Text = txtMoneyBack.Text + interest
                         Else
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
@@ -443,12 +443,12 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 15 Then
                     txtMoneyBack.Text = txtSA.Text * 20 / 100
-                    Dim mm As Double
-                    For month As Integer = 11 To 15
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 11 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 11 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 11 To 15
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 11 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 11 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
@@ -456,12 +456,12 @@ Partial Public Class frmPresentation
 
                 ElseIf yer = 20 Then
                     txtMoneyBack.Text = txtSA.Text * 40 / 100 ' Money Back 
-                    Dim mm As Double
-                    For month As Integer = 16 To 20
-                        mm = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
-                        If month = 16 Then
-                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + mm
-                        ElseIf month > 16 Then
+                    Dim interest As Double
+                    For reinvestYear As Integer = 16 To 20
+                        interest = Val((CDbl(txtReinvestment.Text) + txtMoneyBack.Text) * 8 / 100)
+                        If reinvestYear = 16 Then
+                            txtReinvestment.Text = CDbl(txtReinvestment.Text) + txtMoneyBack.Text + interest
+                        ElseIf reinvestYear > 16 Then
                             txtReinvestment.Text = txtReinvestment.Text + Val(txtReinvestment.Text * 8 / 100)
                         End If
                     Next
