@@ -21,7 +21,7 @@ Public Class frmReportFooter
                     ' A NULL footer shows "No Record", and saving it unedited stores that text.
                     txtReport.Text = "No Record"
                 Else
-                    txtReport.Text = CStr(dataReader("Footer"))
+                    txtReport.Text = dataReader("Footer")
                 End If
             End If
             dataReader.Close()
